@@ -21,12 +21,15 @@ Public Class FormTests
 
     <Fact>
     Public Sub AChoiceSavedOnClosingComesBackOnLoad()
-        ' Two choices in turn, so that a choice saved by an earlier run cannot pass for either.
+        ' Reload reads back what was saved, as the next start does. Two choices in turn, so that a
+        ' choice saved by an earlier run cannot pass for either.
+        Dim settings As Object = GetType(frm稿件檢查器).Assembly.GetType("DrawInspect.My.MySettings").GetProperty("Default").GetValue(Nothing)
         For Each choice In {"CorelDraw X4", "CorelDraw 12"}
             Dim form As New frm稿件檢查器
             form.Show()
             form.Controls("Comb_CorelVer").Text = choice
             form.Close()
+            settings.Reload()
             Using reopened As New frm稿件檢查器
                 reopened.Show()
                 Assert.Equal(choice, reopened.Controls("Comb_CorelVer").Text)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Answers the message boxes that a click opens, in turn, and keeps their texts. Mono's message
 ''' box keeps its text in the field msgbox_text.
@@ -20,7 +18,7 @@ Friend Class MessageBoxes
     Private Sub Answer() Handles timer.Tick
         For Each box As Form In Application.OpenForms
             If box.GetType().Name = "MessageBoxForm" AndAlso box.Visible AndAlso answered.Add(box) Then
-                Texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
                 box.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
                 Exit For
             End If
