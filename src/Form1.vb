@@ -13,7 +13,7 @@ Public Class frm稿件檢查器
         If MsgBox(My.Resources.確定要離開, MsgBoxStyle.YesNo) = MsgBoxResult.No Then
             Exit Sub
         End If
-        End
+        Close()
     End Sub
 
     ''' <summary>
@@ -57,9 +57,9 @@ Public Class frm稿件檢查器
 
     '開始檢查
     Public Sub 開始檢查()
-        ' Runs every checked test on every page and shows one total per checked test. CreateObject
-        ' sits outside the Try, so a failure to reach CorelDRAW is not reported with the version
-        ' hint in the Catch.
+        ' Runs every checked test on every page and shows one total per checked test. A failure to
+        ' reach CorelDRAW is reported with the version hint in the Catch.
+        Try
         Dim CoreApp = CreateObject(CorelVer)
         CoreApp.visible = True '讓Corel看的到
         Dim o, pages
@@ -82,7 +82,6 @@ Public Class frm稿件檢查器
         PageNum = 0
         beepsmg = ""
         SelRange = CoreApp.ActiveSelectionRange
-        Try
 
             pages = CoreApp.ActiveDocument.Pages
 

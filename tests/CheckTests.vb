@@ -71,10 +71,14 @@ Public Class CheckTests
     End Sub
 
     <Fact>
-    Public Sub NoOpenDocumentGivesTheVersionHint()
+    Public Sub NoOpenDocumentOrNoVersionGivesTheVersionHint()
         Using form = Open()
             Environment.SetEnvironmentVariable("CORELDRAW_DOCUMENT", Nothing)
             Dim texts = Check(form, "VialueRadioBitton1")
+            Assert.EndsWith(vbLf & vbCr & "請確定所選擇的CorelDraw版本正確。", texts.Single())
+            ' No version picked yet, as on the first start.
+            CorelVer = Nothing
+            texts = Check(form, "VialueRadioBitton1")
             Assert.EndsWith(vbLf & vbCr & "請確定所選擇的CorelDraw版本正確。", texts.Single())
         End Using
     End Sub
