@@ -19,7 +19,7 @@ Public Class frm稿件檢查器
     ''' <summary>
     ''' Only these three names set CorelVer. Any other text leaves it at its previous value.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.SelectedIndexChanged
+    Private Sub Comb_CorelVer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.SelectedIndexChanged
         Select Case Comb_CorelVer.Text
             Case "CorelDraw 12"
                 CorelVer = "CorelDRAW.Application.12"
@@ -30,7 +30,7 @@ Public Class frm稿件檢查器
         End Select
     End Sub
 
-    Private Sub frmbase_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Form1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim Cancel As Boolean = eventArgs.Cancel
         Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         ' The saved text is put back into the combo box on Load.
@@ -299,7 +299,7 @@ Public Class frm稿件檢查器
 
     End Sub
 
-    Private Sub ValueCheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_OutlineToCMYK.CheckedChanged
+    Private Sub Check_OutlineToCMYK_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_OutlineToCMYK.CheckedChanged
 
     End Sub
 
