@@ -31,8 +31,6 @@ Public Class frm稿件檢查器
     End Sub
 
     Private Sub Form1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         ' The saved text is put back into the combo box on Load.
         My.Settings.CorelVer = Comb_CorelVer.Text
         My.Settings.Save()
@@ -63,7 +61,6 @@ Public Class frm稿件檢查器
         Dim CoreApp = CreateObject(CorelVer)
         CoreApp.visible = True '讓Corel看的到
         Dim o, pages
-        Dim SelRange
         Dim oneshape As Object
         Dim beepsmg As String
         Dim fillToCMYKCount As Integer
@@ -81,7 +78,6 @@ Public Class frm稿件檢查器
         OverPrintOutLineCount = 0
         PageNum = 0
         beepsmg = ""
-        SelRange = CoreApp.ActiveSelectionRange
 
             pages = CoreApp.ActiveDocument.Pages
 
@@ -214,9 +210,7 @@ Public Class frm稿件檢查器
                 End If
 
 
-                Dim AllShapes
                 If Check_OverPrintFill.Checked Then
-                    AllShapes = CoreApp.ActivePage.Shapes
                     For Each oneshape In CoreApp.ActivePage.Shapes
                         '取消疊印填色
                         If oneshape.Fill.Type = 1 AndAlso (oneshape.Fill.Type = 1 And _

@@ -34,12 +34,6 @@ Public Class Application
             Return ActiveDocument?.ActivePage
         End Get
     End Property
-
-    Public ReadOnly Property ActiveSelectionRange As List(Of Shape)
-        Get
-            Return ActivePage?.Shapes.FindAll(Function(s) s.Selected)
-        End Get
-    End Property
 End Class
 
 Public Class Window
