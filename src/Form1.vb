@@ -60,11 +60,11 @@ Public Class frm稿件檢查器
         Try
         Dim CoreApp = CreateObject(CorelVer)
         CoreApp.visible = True '讓Corel看的到
-        Dim o, pages
+        Dim onePage, pages
         Dim oneshape As Object
-        Dim beepsmg As String
+        Dim reportMsg As String
         Dim fillToCMYKCount As Integer
-        Dim OutlineToCmyk As Integer
+        Dim OutlineToCmykCount As Integer
         Dim theTextnum As Integer
         Dim RGBBitmapNum As Integer
         Dim OverPrintFillcount As Integer
@@ -73,11 +73,11 @@ Public Class frm稿件檢查器
         theTextnum = 0
         RGBBitmapNum = 0
         fillToCMYKCount = 0
-        OutlineToCmyk = 0
+        OutlineToCmykCount = 0
         OverPrintFillcount = 0
         OverPrintOutLineCount = 0
         PageNum = 0
-        beepsmg = ""
+        reportMsg = ""
 
             pages = CoreApp.ActiveDocument.Pages
 
@@ -88,11 +88,11 @@ Public Class frm稿件檢查器
                 If allshape.SELECTED = True Then allshape.SELECTED = False
             Next
 
-            For Each o In pages
+            For Each onePage In pages
                 PageNum = PageNum + 1
 
                 ' Pages is indexed from 1. The counter is raised before use, so the first pass
-                ' activates page 1. Every test below works on ActivePage, not on o.
+                ' activates page 1. Every test below works on ActivePage, not on onePage.
                 CoreApp.ActiveDocument.Pages(PageNum).Activate()
 
 
@@ -191,7 +191,7 @@ Public Class frm稿件檢查器
                             If oneshape.Outline.Color.Type = 2 Then
                                 Continue For
                             End If
-                            OutlineToCmyk = OutlineToCmyk + 1
+                            OutlineToCmykCount = OutlineToCmykCount + 1
                             If VialueRadioBitton1.Checked = True Then
                             ElseIf VialueRadioBitton2.Checked = True Then
                                 '將是塊設為顯示
@@ -264,24 +264,24 @@ Public Class frm稿件檢查器
             If Check_TextToCmyk.Checked Then
                 ' Every line starts with its own break, so the message begins with an empty line.
                 ' If no test is checked, the message is empty.
-                beepsmg = beepsmg & vbLf & vbCr & My.Resources.美工文字有 & " " & theTextnum & " " & My.Resources.項
+                reportMsg = reportMsg & vbLf & vbCr & My.Resources.美工文字有 & " " & theTextnum & " " & My.Resources.項
             End If
             If Check_RGB_Bitmap.Checked Then
-                beepsmg = beepsmg & vbLf & vbCr & My.Resources.RGB點陣圖有 & " " & RGBBitmapNum & " " & My.Resources.項
+                reportMsg = reportMsg & vbLf & vbCr & My.Resources.RGB點陣圖有 & " " & RGBBitmapNum & " " & My.Resources.項
             End If
             If Check_FillToCMYK.Checked Then
-                beepsmg = beepsmg & vbLf & vbCr & My.Resources.RGB填色有 & " " & fillToCMYKCount & " " & My.Resources.項
+                reportMsg = reportMsg & vbLf & vbCr & My.Resources.RGB填色有 & " " & fillToCMYKCount & " " & My.Resources.項
             End If
             If Check_OutlineToCMYK.Checked Then
-                beepsmg = beepsmg & vbLf & vbCr & My.Resources.RGB外框有 & " " & OutlineToCmyk & " " & My.Resources.項
+                reportMsg = reportMsg & vbLf & vbCr & My.Resources.RGB外框有 & " " & OutlineToCmykCount & " " & My.Resources.項
             End If
             If Check_OverPrintFill.Checked Then
-                beepsmg = beepsmg & vbLf & vbCr & My.Resources.套印填色有 & " " & OverPrintFillcount & " " & My.Resources.項
+                reportMsg = reportMsg & vbLf & vbCr & My.Resources.套印填色有 & " " & OverPrintFillcount & " " & My.Resources.項
             End If
             If Check_OverPrintOutLine.Checked Then
-                beepsmg = beepsmg & vbLf & vbCr & My.Resources.套印外框有 & " " & OverPrintOutLineCount & " " & My.Resources.項
+                reportMsg = reportMsg & vbLf & vbCr & My.Resources.套印外框有 & " " & OverPrintOutLineCount & " " & My.Resources.項
             End If
-            MsgBox(beepsmg)
+            MsgBox(reportMsg)
             CoreApp.ActiveWindow.ActiveView.ToFitPageHeight()
             ' The reference is dropped only when the run succeeds.
             CoreApp = Nothing
