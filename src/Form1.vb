@@ -213,8 +213,7 @@ Public Class frm稿件檢查器
                 If Check_OverPrintFill.Checked Then
                     For Each oneshape In CoreApp.ActivePage.Shapes
                         '取消疊印填色
-                        If oneshape.Fill.Type = 1 AndAlso (oneshape.Fill.Type = 1 And _
-                            oneshape.OverprintFill) Then
+                        If oneshape.Fill.Type = 1 AndAlso oneshape.OverprintFill Then
                             OverPrintFillcount = OverPrintFillcount + 1
                             If VialueRadioBitton1.Checked = True Then
                             ElseIf VialueRadioBitton2.Checked = True Then
